@@ -1,0 +1,65 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl4 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents picMyImage As System.Windows.Forms.PictureBox
+    Friend WithEvents btniPhone4s1 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s10 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s9 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s8 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s7 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s6 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s5 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s4 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s3 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s2 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s18 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s11 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s12 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s13 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s14 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s15 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s16 As System.Windows.Forms.Button
+    Friend WithEvents btniPhone4s17 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox3gs As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabControl5 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage17 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage18 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage19 As System.Windows.Forms.TabPage
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents btn3Gs14 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs13 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs12 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs11 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs10 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs9 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs8 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs7 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs6 As System.Windows.Forms.Button
+    Friend WithEvents btn3Gs5 As System.Windows.Forms.Button
+
+End Class
