@@ -62,100 +62,98 @@ Partial Public Class Form1
 #End Region
 #Region "3G"
     ''' <summary>
-    ''' The 3G group draws into PictureBox2. This declaration has no Handles clause, so the sub runs
-    ''' only if it is attached with AddHandler or called directly. The same holds for every handler
-    ''' below that is written without Handles.
+    ''' The 3G group draws into PictureBox2.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.PictureBox2.Image = My.Resources._3g1
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.PictureBox2.Image = My.Resources._3g2
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.PictureBox2.Image = My.Resources._3g3
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.PictureBox2.Image = My.Resources._3g4
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.PictureBox2.Image = My.Resources._3g5
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.PictureBox2.Image = My.Resources._3g6
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Me.PictureBox2.Image = My.Resources._3g7
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Me.PictureBox2.Image = My.Resources._3g8
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Me.PictureBox2.Image = My.Resources._3g9
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Me.PictureBox2.Image = My.Resources._3g10
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Me.PictureBox2.Image = My.Resources._3g11
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Me.PictureBox2.Image = My.Resources._3g13
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Me.PictureBox2.Image = My.Resources._3g13
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Me.PictureBox2.Image = My.Resources._3g14
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Me.PictureBox2.Image = My.Resources._3g15
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Me.PictureBox2.Image = My.Resources._3g16
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         Me.PictureBox2.Image = My.Resources._3g17
     End Sub
 
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Me.PictureBox2.Image = My.Resources._3g18
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         Me.PictureBox2.Image = My.Resources._3g19
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         Me.PictureBox2.Image = My.Resources._3g20
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         Me.PictureBox2.Image = My.Resources._3g21
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         Me.PictureBox2.Image = My.Resources._3g22
     End Sub
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         Me.PictureBox2.Image = My.Resources._3g23
     End Sub
 
@@ -165,84 +163,84 @@ Partial Public Class Form1
     ''' The 2G group draws into PictureBox3. Button numbers continue on from the 3G group, so the
     ''' diagram index is the button number minus 23 (Button24 shows _2g1, Button43 shows _2g20).
     ''' </summary>
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         Me.PictureBox3.Image = My.Resources._2g1
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         Me.PictureBox3.Image = My.Resources._2g2
     End Sub
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         Me.PictureBox3.Image = My.Resources._2g3
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         Me.PictureBox3.Image = My.Resources._2g4
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         Me.PictureBox3.Image = My.Resources._2g5
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         Me.PictureBox3.Image = My.Resources._2g6
     End Sub
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         Me.PictureBox3.Image = My.Resources._2g7
     End Sub
 
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         Me.PictureBox3.Image = My.Resources._2g8
     End Sub
 
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         Me.PictureBox3.Image = My.Resources._2g9
     End Sub
 
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         Me.PictureBox3.Image = My.Resources._2g10
     End Sub
 
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         Me.PictureBox3.Image = My.Resources._2g11
     End Sub
 
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         Me.PictureBox3.Image = My.Resources._2g12
     End Sub
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         Me.PictureBox3.Image = My.Resources._2g13
     End Sub
 
-    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         Me.PictureBox3.Image = My.Resources._2g14
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         Me.PictureBox3.Image = My.Resources._2g15
     End Sub
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         Me.PictureBox3.Image = My.Resources._2g16
     End Sub
 
-    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
         Me.PictureBox3.Image = My.Resources._2g17
     End Sub
 
-    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
         Me.PictureBox3.Image = My.Resources._2g18
     End Sub
 
-    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
         Me.PictureBox3.Image = My.Resources._2g19
     End Sub
 
-    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         Me.PictureBox3.Image = My.Resources._2g20
     End Sub
 
@@ -250,11 +248,9 @@ Partial Public Class Form1
 #Region "1G"
     ''' <summary>
     ''' The 1G group draws into PictureBox1. Its resources are bare numbers (_1 to _27), and the
-    ''' index is the button number minus 43 (Button44 shows _1, Button70 shows _27). Button44,
-    ''' Button69 and Button70 have no Handles clause, while Button45 to Button68 do, so wiring
-    ''' differs inside this one group.
+    ''' index is the button number minus 43 (Button44 shows _1, Button70 shows _27).
     ''' </summary>
-    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
         Me.PictureBox1.Image = My.Resources._1
     End Sub
 
@@ -357,11 +353,11 @@ Partial Public Class Form1
         Me.PictureBox1.Image = My.Resources._25
     End Sub
 
-    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
         Me.PictureBox1.Image = My.Resources._26
     End Sub
 
-    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
         Me.PictureBox1.Image = My.Resources._27
     End Sub
 
@@ -496,7 +492,7 @@ Partial Public Class Form1
     ''' This menu item targets PictureBox10, not PictureBox3gs. Choosing it leaves the diagram shown
     ''' in the 3Gs group untouched and replaces whatever another menu item last put in PictureBox10.
     ''' </summary>
-    Private Sub LightsCOILToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LightsCOILToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LightsCOILToolStripMenuItem.Click
         Me.PictureBox10.Image = My.Resources._3Gs_light_coil
     End Sub
 
@@ -504,98 +500,98 @@ Partial Public Class Form1
     ''' PictureBox4 shows ipod41 to ipod423, in two non-consecutive runs of button numbers.
     ''' Button97, Button99, Button101, Button102 and Button111 to Button117 give ipod41 to ipod411.
     ''' Button96, Button98, Button100 and Button103 to Button110 give ipod412 to ipod422, and
-    ''' Button95 gives ipod423. None of these handlers has a Handles clause.
+    ''' Button95 gives ipod423.
     ''' </summary>
-    Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button97.Click
         Me.PictureBox4.Image = My.Resources.ipod41
     End Sub
 
-    Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button99.Click
         Me.PictureBox4.Image = My.Resources.ipod42
     End Sub
 
-    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click
         Me.PictureBox4.Image = My.Resources.ipod43
     End Sub
 
-    Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button102.Click
         Me.PictureBox4.Image = My.Resources.ipod44
     End Sub
 
-    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click
         Me.PictureBox4.Image = My.Resources.ipod45
     End Sub
 
-    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button112.Click
         Me.PictureBox4.Image = My.Resources.ipod46
     End Sub
 
-    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button113.Click
         Me.PictureBox4.Image = My.Resources.ipod47
     End Sub
 
-    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
         Me.PictureBox4.Image = My.Resources.ipod48
     End Sub
 
-    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
         Me.PictureBox4.Image = My.Resources.ipod49
     End Sub
 
-    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
         ' ipod410 is the tenth diagram of the ipod4 set, following ipod49.
         Me.PictureBox4.Image = My.Resources.ipod410
     End Sub
 
-    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click
         Me.PictureBox4.Image = My.Resources.ipod411
     End Sub
 
-    Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button96.Click
         Me.PictureBox4.Image = My.Resources.ipod412
     End Sub
 
-    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button98.Click
         Me.PictureBox4.Image = My.Resources.ipod413
     End Sub
 
-    Private Sub Button100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button100.Click
         Me.PictureBox4.Image = My.Resources.ipod414
     End Sub
 
-    Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click
         Me.PictureBox4.Image = My.Resources.ipod415
     End Sub
 
-    Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click
         Me.PictureBox4.Image = My.Resources.ipod416
     End Sub
 
-    Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button105.Click
         Me.PictureBox4.Image = My.Resources.ipod417
     End Sub
 
-    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
         Me.PictureBox4.Image = My.Resources.ipod418
     End Sub
 
-    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
         Me.PictureBox4.Image = My.Resources.ipod419
     End Sub
 
-    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
         Me.PictureBox4.Image = My.Resources.ipod420
     End Sub
 
-    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button109.Click
         Me.PictureBox4.Image = My.Resources.ipod421
     End Sub
 
-    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
         Me.PictureBox4.Image = My.Resources.ipod422
     End Sub
 
-    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
         Me.PictureBox4.Image = My.Resources.ipod423
     End Sub
 
@@ -604,63 +600,63 @@ Partial Public Class Form1
     ''' to Button125 give 8 to 14, and Button118 gives 15. The lowest button number therefore shows
     ''' the last diagram.
     ''' </summary>
-    Private Sub Button126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button126.Click
         Me.PictureBox5.Image = My.Resources.ipod31
     End Sub
 
-    Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button127.Click
         Me.PictureBox5.Image = My.Resources.ipod32
     End Sub
 
-    Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button128.Click
         Me.PictureBox5.Image = My.Resources.ipod33
     End Sub
 
-    Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button129.Click
         Me.PictureBox5.Image = My.Resources.ipod34
     End Sub
 
-    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button130.Click
         Me.PictureBox5.Image = My.Resources.ipod35
     End Sub
 
-    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button131.Click
         Me.PictureBox5.Image = My.Resources.ipod36
     End Sub
 
-    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button132.Click
         Me.PictureBox5.Image = My.Resources.ipod37
     End Sub
 
-    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button119.Click
         Me.PictureBox5.Image = My.Resources.ipod38
     End Sub
 
-    Private Sub Button120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button120.Click
         Me.PictureBox5.Image = My.Resources.ipod39
     End Sub
 
-    Private Sub Button121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button121.Click
         Me.PictureBox5.Image = My.Resources.ipod310
     End Sub
 
-    Private Sub Button122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button122.Click
         Me.PictureBox5.Image = My.Resources.ipod311
     End Sub
 
-    Private Sub Button123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button123.Click
         Me.PictureBox5.Image = My.Resources.ipod312
     End Sub
 
-    Private Sub Button124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button124.Click
         Me.PictureBox5.Image = My.Resources.ipod313
     End Sub
 
-    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button125.Click
         Me.PictureBox5.Image = My.Resources.ipod314
     End Sub
 
-    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button118.Click
         Me.PictureBox5.Image = My.Resources.ipod315
     End Sub
 
@@ -668,67 +664,67 @@ Partial Public Class Form1
     ''' PictureBox6 shows ipod21 to ipod216. Button141 to Button148 give diagrams 1 to 8, and
     ''' Button133 to Button140 give 9 to 16.
     ''' </summary>
-    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button141.Click
         Me.PictureBox6.Image = My.Resources.ipod21
     End Sub
 
-    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button142.Click
         Me.PictureBox6.Image = My.Resources.ipod22
     End Sub
 
-    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button143.Click
         Me.PictureBox6.Image = My.Resources.ipod23
     End Sub
 
-    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button144.Click
         Me.PictureBox6.Image = My.Resources.ipod24
     End Sub
 
-    Private Sub Button145_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button145_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button145.Click
         Me.PictureBox6.Image = My.Resources.ipod25
     End Sub
 
-    Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button146.Click
         Me.PictureBox6.Image = My.Resources.ipod26
     End Sub
 
-    Private Sub Button147_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button147_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button147.Click
         Me.PictureBox6.Image = My.Resources.ipod27
     End Sub
 
-    Private Sub Button148_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button148_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button148.Click
         Me.PictureBox6.Image = My.Resources.ipod28
     End Sub
 
-    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button133.Click
         Me.PictureBox6.Image = My.Resources.ipod29
     End Sub
 
-    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button134.Click
         Me.PictureBox6.Image = My.Resources.ipod210
     End Sub
 
-    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button135.Click
         Me.PictureBox6.Image = My.Resources.ipod211
     End Sub
 
-    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button136.Click
         Me.PictureBox6.Image = My.Resources.ipod212
     End Sub
 
-    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button137.Click
         Me.PictureBox6.Image = My.Resources.ipod213
     End Sub
 
-    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button138.Click
         Me.PictureBox6.Image = My.Resources.ipod214
     End Sub
 
-    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button139.Click
         Me.PictureBox6.Image = My.Resources.ipod215
     End Sub
 
-    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button140.Click
         Me.PictureBox6.Image = My.Resources.ipod216
     End Sub
 
@@ -736,85 +732,84 @@ Partial Public Class Form1
     ''' PictureBox7 shows ipod11 to ipod114. Button156 to Button162 give diagrams 1 to 7, and
     ''' Button149 to Button155 give 8 to 14.
     ''' </summary>
-    Private Sub Button156_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button156_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button156.Click
         Me.PictureBox7.Image = My.Resources.ipod11
     End Sub
 
-    Private Sub Button157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button157.Click
         Me.PictureBox7.Image = My.Resources.ipod12
     End Sub
 
-    Private Sub Button158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button158.Click
         Me.PictureBox7.Image = My.Resources.ipod13
     End Sub
 
-    Private Sub Button159_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button159_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button159.Click
         Me.PictureBox7.Image = My.Resources.ipod14
     End Sub
 
-    Private Sub Button160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button160.Click
         Me.PictureBox7.Image = My.Resources.ipod15
     End Sub
 
-    Private Sub Button161_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button161_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button161.Click
         Me.PictureBox7.Image = My.Resources.ipod16
     End Sub
 
-    Private Sub Button162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button162.Click
         Me.PictureBox7.Image = My.Resources.ipod17
     End Sub
 
-    Private Sub Button149_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button149_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button149.Click
         Me.PictureBox7.Image = My.Resources.ipod18
     End Sub
 
-    Private Sub Button150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button150.Click
         Me.PictureBox7.Image = My.Resources.ipod19
     End Sub
 
-    Private Sub Button151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button151.Click
         Me.PictureBox7.Image = My.Resources.ipod110
     End Sub
 
-    Private Sub Button152_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button152_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button152.Click
         Me.PictureBox7.Image = My.Resources.ipod111
     End Sub
 
-    Private Sub Button153_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button153_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button153.Click
         Me.PictureBox7.Image = My.Resources.ipod112
     End Sub
 
-    Private Sub Button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button154.Click
         Me.PictureBox7.Image = My.Resources.ipod113
     End Sub
 
-    Private Sub Button155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button155.Click
         Me.PictureBox7.Image = My.Resources.ipod114
     End Sub
 
     ''' <summary>
-    ''' The four menu item handlers from here on all write to PictureBox10 and have no Handles
-    ''' clause. Each one replaces the image left there by any other, including the LightsCOIL item
-    ''' above.
+    ''' The four menu item handlers from here on all write to PictureBox10. Each one replaces the
+    ''' image left there by any other, including the LightsCOIL item above.
     ''' </summary>
-    Private Sub IPhone4A4ICToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IPhone4A4ICToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPhone4A4ICToolStripMenuItem.Click
         Me.PictureBox10.Image = My.Resources.iphone4_A4_IC
     End Sub
 
 
-    Private Sub IPhone4LCDLightProblemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IPhone4LCDLightProblemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPhone4LCDLightProblemToolStripMenuItem.Click
         Me.PictureBox10.Image = My.Resources.iphone4_LCD_light_Problem
     End Sub
     ''' <summary>
     ''' This item and the one below show two separate resources, iphone4_mic_problem_2 and
     ''' iPhone4_mic_problem, in the same shared box.
     ''' </summary>
-    Private Sub IPhone4MicProblem2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IPhone4MicProblem2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPhone4MicProblem2ToolStripMenuItem.Click
         Me.PictureBox10.Image = My.Resources.iphone4_mic_problem_2
     End Sub
 
 
-    Private Sub IPhone4MicProblemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IPhone4MicProblemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPhone4MicProblemToolStripMenuItem.Click
         ' VB identifiers are case-insensitive, so the capital P in iPhone4 does not matter to the
         ' compiler. Two resources whose names differ only in case would still clash as properties.
         Me.PictureBox10.Image = My.Resources.iPhone4_mic_problem

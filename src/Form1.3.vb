@@ -2,11 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "IPhone4 mic"
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if it is attached to a menu item's Click
-    ''' event with AddHandler. The same holds for every handler down to the 3gs earpiece one.
-    ''' </summary>
-    Private Sub IPhone4MicToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4MicToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4MicToolStripMenuItem.Click
         ' My.Resources members are strongly typed. Renaming or removing this resource makes this
         ' line fail to compile rather than show a blank picture, and the same applies to every
         ' handler below.
@@ -14,73 +10,73 @@ Partial Public Class Form1
     End Sub
 #End Region
 #Region "IPhone4 no buzzer"
-    Private Sub IPhone4NoBuzzerToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4NoBuzzerToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4NoBuzzerToolStripMenuItem.Click
         PictureBox10.Image = My.Resources.iPhone4_no_buzzer
     End Sub
 #End Region
 #Region "IPhone4 Shorted"
-    Private Sub IPhone4ShortedToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4ShortedToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4ShortedToolStripMenuItem.Click
         PictureBox10.Image = My.Resources.iphone4_shorted
     End Sub
 #End Region
 #Region "iPhone 4 shorted 1"
-    Private Sub IPhone4Shorted1ToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4Shorted1ToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4Shorted1ToolStripMenuItem.Click
         PictureBox10.Image = My.Resources.iPhone4_shorted1
     End Sub
 #End Region
 #Region "iPhone 4 shorted 2"
-    Private Sub IPhone4Shorted2ToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4Shorted2ToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4Shorted2ToolStripMenuItem.Click
         PictureBox10.Image = My.Resources.iphone4_shorted2
     End Sub
 #End Region
 #Region "IPhone4 USB IC"
-    Private Sub IPhone4USBICToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4USBICToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4USBICToolStripMenuItem.Click
         PictureBox10.Image = My.Resources.iPhone4_USB_IC
     End Sub
 #End Region
 #Region "iPhone4 usb or charging problem"
-    Private Sub IPhone4USBOrChargingProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4USBOrChargingProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4USBOrChargingProblemToolStripMenuItem.Click
         PictureBox10.Image = My.Resources.iPhone4_USB_or_Charging_problem
     End Sub
 #End Region
 #Region "iPhone4 wifi problem"
-    Private Sub IPhone4WIFIProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub IPhone4WIFIProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles IPhone4WIFIProblemToolStripMenuItem.Click
         PictureBox10.Image = My.Resources.iPhone4_wifi_problem
     End Sub
 #End Region
 #Region "3gs no display"
-    Private Sub GsNoDisplayToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub GsNoDisplayToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles GsNoDisplayToolStripMenuItem.Click
         PictureBox10.Image = My.Resources._3gs__nodisplay
     End Sub
 #End Region
 #Region "3Gs_antenna"
-    Private Sub GsAntennaToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub GsAntennaToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles GsAntennaToolStripMenuItem.Click
         PictureBox10.Image = My.Resources._3Gs_antenna
     End Sub
 #End Region
 #Region "3gs Camera problem"
-    Private Sub GsCameraProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub GsCameraProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles GsCameraProblemToolStripMenuItem.Click
         PictureBox10.Image = My.Resources._3gs_camera_problem
     End Sub
 #End Region
 #Region "3gs camera solution"
-    Private Sub GsCameraSolutionToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub GsCameraSolutionToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles GsCameraSolutionToolStripMenuItem.Click
         PictureBox10.Image = My.Resources._3gs_camerasolution
     End Sub
 #End Region
 #Region "3gs display problem"
-    Private Sub GsDisplayProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub GsDisplayProblemToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles GsDisplayProblemToolStripMenuItem.Click
         PictureBox10.Image = My.Resources._3gs_display_problem
     End Sub
 #End Region
 #Region "3gs earpiece"
-    Private Sub GsEarpieceToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs)
+    Private Sub GsEarpieceToolStripMenuItem_Click( sender As System.Object,  e As System.EventArgs) Handles GsEarpieceToolStripMenuItem.Click
         PictureBox10.Image = My.Resources._3gs_earpiece
     End Sub
 #End Region
 #Region "3gs mb 1"
     ''' <summary>
-    ''' From here on each handler is bound with Handles. The named menu item must exist as a
+    ''' Each handler is bound with Handles. The named menu item must exist as a
     ''' WithEvents field on this form, and renaming it in the designer means renaming it in this
     ''' clause too.
     ''' </summary>

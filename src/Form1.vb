@@ -146,24 +146,24 @@ Partial Public Class Form1
     ''' The 3GS pictures go to PictureBox3gs rather than picMyImage. Choosing a 3GS guide leaves the
     ''' current 4S picture in place, and the other way round.
     ''' </summary>
-    Private Sub btn3Gs1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn3Gs1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3Gs1.Click
 
         ' The leading underscore is needed because a Visual Basic identifier cannot start with a
         ' digit. A resource whose name starts with "3" is reached through _3Gs1.
         PictureBox3gs.Image = My.Resources._3Gs1
 
     End Sub
-    Private Sub btn3Gs2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn3Gs2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3Gs2.Click
 
         PictureBox3gs.Image = My.Resources._3Gs2
 
     End Sub
-    Private Sub btn3Gs3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn3Gs3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3Gs3.Click
 
         PictureBox3gs.Image = My.Resources._3Gs3
 
     End Sub
-    Private Sub btn3Gs4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn3Gs4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3Gs4.Click
 
         PictureBox3gs.Image = My.Resources._3Gs4
 
