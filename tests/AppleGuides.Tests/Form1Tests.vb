@@ -116,4 +116,27 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' The ABOUT tab's buttons hand their addresses to the browser: stubs/iexplore, run through
+    ' stubs/with-browser, adds each address that it is given to the file that IEXPLORE_LOG names.
+    <Fact>
+    Public Sub AboutButtonsHandTheirAddressesToTheBrowser()
+        Dim log = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("IEXPLORE_LOG", log)
+        Using form = StartForm()
+            Dim page = OpenTab(form, "ABOUT")
+            Dim opened = 0
+            For Each link In {"Button72 http://www.repairforum.example/forum", "Button163 http://www.repairguides.example"}
+                Dim parts = link.Split(" "c)
+                CType(page.Controls(parts(0)), Button).PerformClick()
+                opened += 1
+                ' Shell does not wait for the browser.
+                Dim deadline = Now.AddSeconds(10)
+                While IO.File.ReadAllLines(log).Length < opened AndAlso Now < deadline
+                    Threading.Thread.Sleep(100)
+                End While
+                Assert.Equal(parts(1), IO.File.ReadAllLines(log).ElementAtOrDefault(opened - 1))
+            Next
+        End Using
+    End Sub
+
 End Class
