@@ -4,8 +4,6 @@ Imports System.Resources
 Imports System.Windows.Forms
 Imports Xunit
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class Form1Tests
 
     Private Shared ReadOnly Pictures As New ResourceManager("Apple_Guides.Resources", GetType(Form1).Assembly)
