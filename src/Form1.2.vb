@@ -109,7 +109,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Me.PictureBox2.Image = My.Resources._3g13
+        Me.PictureBox2.Image = My.Resources._3g12
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click

@@ -64,8 +64,6 @@ Public Class Form1Tests
             Assert.Equal(steps, buttons.Count)
             For Each button In buttons
                 Dim number = CInt(New String(button.Text.Where(AddressOf Char.IsDigit).ToArray()))
-                ' The resources hold no _3g12: Step12 of the iPhone3G tab shows _3g13.
-                If prefix = "_3g" AndAlso number = 12 Then number = 13
                 button.PerformClick()
                 Assert.Equal(SizeOf(prefix & number), picture.Image.Size)
             Next
