@@ -240,14 +240,13 @@ Partial Public Class Form1
 #End Region
 #Region "Link pages"
     Private Sub Button163_Click( sender As System.Object,  e As System.EventArgs) Handles Button163.Click
-    ' Changing the linked site means editing only this string. It reaches the browser as a
-    ' command-line argument appended after a space.
-    Dim webAddress As String = "http://www.repairguides.example"
-    ' Shell returns at once without waiting for the browser because Wait is False. The -1 timeout
-    ' has an effect only when Wait is True. MinimizedFocus starts the window minimized but gives
-    ' it focus. If the program at this path cannot be found, Shell raises an exception, and with
-    ' no handler here it leaves the Click event.
-    Shell("c:\program files\Internet Explorer\iexplore " & webAddress, AppWinStyle.MinimizedFocus, False, -1)
-End Sub
+        ' Changing the linked site means editing only this string. It reaches the browser as a
+        ' command-line argument appended after a space.
+        Dim webAddress As String = "http://www.repairguides.example"
+        ' Shell returns at once without waiting for the browser. MinimizedFocus starts the window
+        ' minimized but gives it focus. If the program at this path cannot be found, Shell raises
+        ' an exception, and with no handler here it leaves the Click event.
+        Shell("c:\program files\Internet Explorer\iexplore " & webAddress, AppWinStyle.MinimizedFocus)
+    End Sub
 #End Region
 End Class

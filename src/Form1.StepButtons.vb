@@ -373,11 +373,11 @@ Partial Public Class Form1
         ' The address is appended after a space on the command line, so the browser receives it as
         ' its argument.
         sURL = "http://www.repairforum.example/forum"
-        ' Shell starts the process and returns at once without waiting for it to exit. Style 2 is
-        ' AppWinStyle.MinimizedFocus, so the browser window opens minimized but takes the focus.
+        ' Shell starts the process and returns at once without waiting for it to exit. With
+        ' MinimizedFocus the browser window opens minimized but takes the focus.
         ' If the executable is not found, Shell throws FileNotFoundException, and nothing in this
         ' handler catches it.
-        Shell("c:\program files\Internet Explorer\iexplore " & sURL, 2)
+        Shell("c:\program files\Internet Explorer\iexplore " & sURL, AppWinStyle.MinimizedFocus)
     End Sub
 
     ''' <summary>
