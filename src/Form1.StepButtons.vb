@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The numbers in these field names do not follow the region order below. PictureBox1 serves
-    ''' the 1G group, PictureBox2 the 3G group and PictureBox3 the 2G group.
+    ''' the iPad3 group, PictureBox2 the 3G group and PictureBox3 the 2G group.
     ''' </summary>
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
@@ -245,9 +245,9 @@ Partial Public Class Form1
     End Sub
 
 #End Region
-#Region "1G"
+#Region "iPad3"
     ''' <summary>
-    ''' The 1G group draws into PictureBox1. Its resources are bare numbers (_1 to _27), and the
+    ''' The iPad3 group draws into PictureBox1. Its resources are bare numbers (_1 to _27), and the
     ''' index is the button number minus 43 (Button44 shows _1, Button70 shows _27).
     ''' </summary>
     Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
