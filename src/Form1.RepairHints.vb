@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
 #Region "IPhone4 mic"
     Private Sub IPhone4MicToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles IPhone4MicToolStripMenuItem.Click

@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The numbers in these field names do not follow the region order below. PictureBox1 serves

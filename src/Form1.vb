@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' WithEvents lets the Handles clauses in this form bind to these items. Assigning a new object
